@@ -44,6 +44,7 @@ Public Class frmMain
     ' length throws.
     ReDim Buff(15)
     ProviderRandom.GetBytes(Buff)
+    ProviderRandom.Dispose()
     RndGuid = New GUID(Buff)
     ' Default format is 32 hex digits in 8-4-4-4-12 groups with hyphens and no braces.
     txtMain.Text = RndGuid.ToString
@@ -90,6 +91,7 @@ Public Class frmMain
 
     AboutDialog = New frmAbout
     AboutDialog.ShowDialog()
+    AboutDialog.Dispose()
 
   End Sub
 
