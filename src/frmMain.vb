@@ -53,12 +53,9 @@ Public Class frmMain
 
   Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
 
-    Dim Value As String
-
-    Value = txtMain.Text
     If txtMain.Text <> "" Then
       ' True keeps the text on the clipboard after the program exits.
-      System.Windows.Forms.Clipboard.SetDataObject(Value, True)
+      System.Windows.Forms.Clipboard.SetDataObject(txtMain.Text, True)
     End If
 
   End Sub
@@ -74,7 +71,7 @@ Public Class frmMain
   Private Sub mnuLaunch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLaunch.Click
 
     Try
-      Dim s As Integer = Shell("REGEDIT.EXE", AppWinStyle.NormalFocus)
+      Shell("REGEDIT.EXE", AppWinStyle.NormalFocus)
     Catch
       ' Err.Description holds the message of the exception caught from Shell.
       MessageBox.Show(VB.Err.Description, "Felmeddelande", MessageBoxButtons.OK, MessageBoxIcon.Error)
